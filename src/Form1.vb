@@ -17,36 +17,36 @@ Public Class Form1
     ''' start after about one second of 20 × 50 ms sleeps.
     ''' </summary>
     Private Sub mnuMouseGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMouseGo.Click
-        Dim intX As Integer
-        Dim intY As Integer
-        Dim intO As Integer
-        Dim intP As Integer
+        Dim intRight As Integer
+        Dim intLeft As Integer
+        Dim intUp As Integer
+        Dim intDown As Integer
 
-        For intX = 1 To 5
+        For intRight = 1 To 5
             picPlayer.Left += 10
             ' Sleep blocks the UI thread, so Refresh repaints now; otherwise only the final
             ' position would show.
             Refresh()
             System.Threading.Thread.Sleep(50)
-        Next intX
+        Next intRight
 
-        For intY = 1 To 5
+        For intLeft = 1 To 5
             picPlayer.Left -= 10
             Refresh()
             System.Threading.Thread.Sleep(50)
-        Next intY
+        Next intLeft
 
-        For intO = 1 To 5
+        For intUp = 1 To 5
             picPlayer.Top -= 10
             Refresh()
             System.Threading.Thread.Sleep(50)
-        Next intO
+        Next intUp
 
-        For intP = 1 To 5
+        For intDown = 1 To 5
             picPlayer.Top += 10
             Refresh()
             System.Threading.Thread.Sleep(50)
-        Next intP
+        Next intDown
     End Sub
 
     Private Sub mnuFileExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuFileExit.Click
